@@ -1,0 +1,160 @@
+Partial Class frmDepletion
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.grpInfo = New System.Windows.Forms.GroupBox
+        Me.lblCount = New System.Windows.Forms.TextBox
+        Me.cmdMakeZero = New System.Windows.Forms.Button
+        Me.cmdSubtract = New System.Windows.Forms.Button
+        Me.cmdAdd = New System.Windows.Forms.Button
+        Me.lblC = New System.Windows.Forms.Label
+        Me.cmdClose = New System.Windows.Forms.Button
+        Me.txtCColor = New System.Windows.Forms.TextBox
+        Me.lblColor = New System.Windows.Forms.Label
+        Me.txtCName = New System.Windows.Forms.TextBox
+        Me.lblName = New System.Windows.Forms.Label
+        Me.grpInfo.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'grpInfo
+        '
+        Me.grpInfo.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblCount, Me.cmdMakeZero, Me.cmdSubtract, Me.cmdAdd, Me.lblC, Me.cmdClose, Me.txtCColor, Me.lblColor, Me.txtCName, Me.lblName})
+        Me.grpInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.grpInfo.Name = "grpInfo"
+        Me.grpInfo.Size = New System.Drawing.Size(322, 119)
+        Me.grpInfo.TabIndex = 0
+        Me.grpInfo.TabStop = False
+        '
+        'lblCount
+        '
+        Me.lblCount.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lblCount.Location = New System.Drawing.Point(64, 84)
+        Me.lblCount.Name = "lblCount"
+        Me.lblCount.Size = New System.Drawing.Size(144, 20)
+        Me.lblCount.TabIndex = 3
+        Me.lblCount.Text = ""
+        '
+        'cmdMakeZero
+        '
+        Me.cmdMakeZero.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.cmdMakeZero.Location = New System.Drawing.Point(232, 48)
+        Me.cmdMakeZero.Name = "cmdMakeZero"
+        Me.cmdMakeZero.Size = New System.Drawing.Size(76, 24)
+        Me.cmdMakeZero.TabIndex = 6
+        Me.cmdMakeZero.Text = "Make 0"
+        '
+        'cmdSubtract
+        '
+        Me.cmdSubtract.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.cmdSubtract.Location = New System.Drawing.Point(280, 16)
+        Me.cmdSubtract.Name = "cmdSubtract"
+        Me.cmdSubtract.Size = New System.Drawing.Size(28, 24)
+        Me.cmdSubtract.TabIndex = 5
+        Me.cmdSubtract.Text = "-"
+        '
+        'cmdAdd
+        '
+        Me.cmdAdd.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.cmdAdd.Location = New System.Drawing.Point(232, 16)
+        Me.cmdAdd.Name = "cmdAdd"
+        Me.cmdAdd.Size = New System.Drawing.Size(28, 24)
+        Me.cmdAdd.TabIndex = 4
+        Me.cmdAdd.Text = "+"
+        '
+        'lblC
+        '
+        Me.lblC.AutoSize = True
+        Me.lblC.Location = New System.Drawing.Point(16, 88)
+        Me.lblC.Name = "lblC"
+        Me.lblC.Size = New System.Drawing.Size(38, 13)
+        Me.lblC.TabIndex = 18
+        Me.lblC.Text = "Count:"
+        '
+        'cmdClose
+        '
+        Me.cmdClose.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.cmdClose.Location = New System.Drawing.Point(232, 80)
+        Me.cmdClose.Name = "cmdClose"
+        Me.cmdClose.Size = New System.Drawing.Size(76, 24)
+        Me.cmdClose.TabIndex = 7
+        Me.cmdClose.Text = "Close"
+        '
+        'txtCColor
+        '
+        Me.txtCColor.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtCColor.Location = New System.Drawing.Point(64, 52)
+        Me.txtCColor.Name = "txtCColor"
+        Me.txtCColor.Size = New System.Drawing.Size(144, 20)
+        Me.txtCColor.TabIndex = 2
+        Me.txtCColor.Text = ""
+        '
+        'lblColor
+        '
+        Me.lblColor.AutoSize = True
+        Me.lblColor.Location = New System.Drawing.Point(16, 56)
+        Me.lblColor.Name = "lblColor"
+        Me.lblColor.Size = New System.Drawing.Size(34, 13)
+        Me.lblColor.TabIndex = 8
+        Me.lblColor.Text = "Color:"
+        '
+        'txtCName
+        '
+        Me.txtCName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtCName.Location = New System.Drawing.Point(64, 20)
+        Me.txtCName.Name = "txtCName"
+        Me.txtCName.Size = New System.Drawing.Size(144, 20)
+        Me.txtCName.TabIndex = 1
+        Me.txtCName.Text = ""
+        '
+        'lblName
+        '
+        Me.lblName.AutoSize = True
+        Me.lblName.Location = New System.Drawing.Point(16, 24)
+        Me.lblName.Name = "lblName"
+        Me.lblName.Size = New System.Drawing.Size(38, 13)
+        Me.lblName.TabIndex = 6
+        Me.lblName.Text = "Name:"
+        '
+        'frmDepletion
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(322, 119)
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.grpInfo})
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmDepletion"
+        Me.Text = "Depletion Counter:"
+        Me.grpInfo.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents lblColor As System.Windows.Forms.Label
+    Friend WithEvents lblName As System.Windows.Forms.Label
+    Friend WithEvents cmdClose As System.Windows.Forms.Button
+    Friend WithEvents grpInfo As System.Windows.Forms.GroupBox
+    Friend WithEvents txtCColor As System.Windows.Forms.TextBox
+    Friend WithEvents txtCName As System.Windows.Forms.TextBox
+    Friend WithEvents cmdAdd As System.Windows.Forms.Button
+    Friend WithEvents lblC As System.Windows.Forms.Label
+    Friend WithEvents lblCount As System.Windows.Forms.TextBox
+    Friend WithEvents cmdMakeZero As System.Windows.Forms.Button
+    Friend WithEvents cmdSubtract As System.Windows.Forms.Button
+End Class

@@ -17,7 +17,7 @@ Public Class frmAbout
     Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Both paths hang off strPathStatment; if either file is missing, the call throws
         ' FileNotFoundException.
-        Me.picLogo.Image = Image.FromFile(strPathStatment & "\Images\logo.jpg")
+        Me.picLogo.Image = Image.FromFile(strPathStatment & "/Images/logo.jpg")
         Me.lblVersion.Text = "Version: " & FileVersionInfo.GetVersionInfo(strPathStatment & "\thescore.exe").ProductVersion
     End Sub
 End Class

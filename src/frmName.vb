@@ -29,7 +29,7 @@ Public Class frmName
         strName = "Enemy: " & "Undefined"
         Me.Dispose(True)
     End Sub
-    Private Sub txtName_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtName_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtName.KeyUp
         If e.KeyCode = Keys.Enter Then
             cmdEdit.PerformClick()
         End If

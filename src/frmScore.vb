@@ -54,8 +54,8 @@ Public Class frmScore
             cnTemp.Close()
         End If
         ' YPic is the setting written when you choose your picture from the menu.
-        picYou.Image = Image.FromFile(GetSetting("The Score", "Options", "YPic", (strPathStatment & "\Images\na.gif")))
-        picEnemy.Image = Image.FromFile(strPathStatment & "\Images\na.gif")
+        picYou.Image = Image.FromFile(GetSetting("The Score", "Options", "YPic", (strPathStatment & "/Images/na.gif")))
+        picEnemy.Image = Image.FromFile(strPathStatment & "/Images/na.gif")
         lblHP.Text = "20"
         lblCD.Text = "0"
         lblCH.Text = "0"
@@ -362,8 +362,8 @@ Public Class frmScore
             FileOpen(fileNum, strPathStatment & "\RoundData.tmp", OpenMode.Output, OpenAccess.Write, OpenShare.Default)
             ' Your picture comes from the saved YPic setting, falling back to na.gif. The enemy
             ' picture is never saved, so it returns to na.gif every game.
-            picYou.Image = Image.FromFile(GetSetting("The Score", "Options", "YPic", strPathStatment & "\Images\na.gif"))
-            picEnemy.Image = Image.FromFile(strPathStatment & "\Images\na.gif")
+            picYou.Image = Image.FromFile(GetSetting("The Score", "Options", "YPic", strPathStatment & "/Images/na.gif"))
+            picEnemy.Image = Image.FromFile(strPathStatment & "/Images/na.gif")
             lblHP.Text = "20"
             lblCD.Text = "0"
             lblCH.Text = "0"
@@ -432,8 +432,8 @@ Public Class frmScore
         GetSettings()
         fileNum = FreeFile()
         FileOpen(fileNum, strPathStatment & "\RoundData.tmp", OpenMode.Output, OpenAccess.Write, OpenShare.Default)
-        picYou.Image = Image.FromFile(GetSetting("The Score", "Options", "YPic", strPathStatment & "\Images\na.gif"))
-        picEnemy.Image = Image.FromFile(strPathStatment & "\Images\na.gif")
+        picYou.Image = Image.FromFile(GetSetting("The Score", "Options", "YPic", strPathStatment & "/Images/na.gif"))
+        picEnemy.Image = Image.FromFile(strPathStatment & "/Images/na.gif")
         lblHP.Text = "20"
         lblCD.Text = "0"
         lblCH.Text = "0"
@@ -497,8 +497,8 @@ Public Class frmScore
         GetSettings()
         fileNum = FreeFile()
         FileOpen(fileNum, strPathStatment & "\RoundData.tmp", OpenMode.Output, OpenAccess.Write, OpenShare.Default)
-        picYou.Image = Image.FromFile(GetSetting("The Score", "Options", "YPic", strPathStatment & "\Images\na.gif"))
-        picEnemy.Image = Image.FromFile(strPathStatment & "\Images\na.gif")
+        picYou.Image = Image.FromFile(GetSetting("The Score", "Options", "YPic", strPathStatment & "/Images/na.gif"))
+        picEnemy.Image = Image.FromFile(strPathStatment & "/Images/na.gif")
         lblHP.Text = "20"
         lblCD.Text = "0"
         lblCH.Text = "0"

@@ -14,7 +14,7 @@ Public Class frmTry
         ' Val gives 0 for an empty or non-numeric value, so a missing count shows 30; "12" shows
         ' 18, and counts above 30 show negative.
         lblTrys.Text = "Trys Left: " & 30 - Val(strShows)
-        picLogo.Image = System.Drawing.Image.FromFile(strPathStatment & "\Images\logo.jpg")
+        picLogo.Image = System.Drawing.Image.FromFile(strPathStatment & "/Images/logo.jpg")
         lblVersion.Text = "Version: " & System.Diagnostics.FileVersionInfo.GetVersionInfo(strPathStatment & "\thescore.exe").ProductVersion
     End Sub
     Private Sub cmdRoll_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRoll.Click

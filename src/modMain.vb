@@ -19,7 +19,7 @@ Module modMain
     Public fileNum As Integer
 
     Public Sub Main()
-        strPathStatment = Application.StartupPath
+        strPathStatment = IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location)
         strConn = "Data Source=" & IO.Path.Combine(strPathStatment, "TheScore.db")
         strConn1 = "Data Source=" & IO.Path.Combine(strPathStatment, "Cards.db")
         GetSetReg()

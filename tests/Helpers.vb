@@ -47,27 +47,44 @@ Public Module Helpers
         Return frmX
     End Function
 
+    Private ReadOnly pending As New List(Of Timer)
+
+    ''' <summary>
+    ''' Closes every window; a recorder whose game is on is told to close without saving.
+    ''' </summary>
     Public Sub CloseAll()
+        pending.ForEach(Sub(t) t.Stop())
+        Answer(Reply(DialogResult.OK))
         For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
             f.Close()
         Next
+        pending.ForEach(Sub(t) t.Stop())
+        pending.Clear()
         frmX = Nothing
     End Sub
 
     ''' <summary>
-    ''' Answers the next windows that open while the job runs, one step each, in order.
+    ''' Answers the next windows other than MDI children that open while the job runs, one step
+    ''' each, in order.
     ''' </summary>
     Public Sub Answer(ByVal ParamArray steps() As Action(Of Form))
         Dim queue As New Queue(Of Action(Of Form))(steps)
         Dim seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim tmr As New Timer With {.Interval = 50}
+        Dim started As Date = Date.Now
+        pending.Add(tmr)
         AddHandler tmr.Tick, Sub()
-                                 If queue.Count = 0 Then
+                                 ' A window that the job should have closed by now is closed here,
+                                 ' so that the test fails rather than waits.
+                                 If Date.Now - started > TimeSpan.FromSeconds(10) Then
                                      tmr.Stop()
-                                     Return
+                                     For Each f As Form In seen.Where(Function(w) w.Visible And w.Modal).ToList()
+                                         f.DialogResult = DialogResult.Cancel
+                                     Next
                                  End If
+                                 If queue.Count = 0 Then Return
                                  For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                     If f.Visible And Not seen.Contains(f) Then
+                                     If f.Visible And Not f.IsMdiChild And Not seen.Contains(f) Then
                                          seen.Add(f)
                                          f.BeginInvoke(queue.Dequeue(), f)
                                          Exit For

@@ -42,12 +42,12 @@ Partial Class frmBuild
         Me.lstLib.View = System.Windows.Forms.View.Details
         Me.lstLib.Location = New System.Drawing.Point(8, 8)
         Me.lstLib.Name = "lstLib"
-        Me.lstLib.Size = New System.Drawing.Size(296, 344)
+        Me.lstLib.Size = New System.Drawing.Size(272, 296)
         Me.lstLib.TabIndex = 0
         '
         'lbl1
         '
-        Me.lbl1.Location = New System.Drawing.Point(8, 364)
+        Me.lbl1.Location = New System.Drawing.Point(8, 320)
         Me.lbl1.Name = "lbl1"
         Me.lbl1.Size = New System.Drawing.Size(48, 16)
         Me.lbl1.TabIndex = 1
@@ -55,7 +55,7 @@ Partial Class frmBuild
         '
         'txtCopies
         '
-        Me.txtCopies.Location = New System.Drawing.Point(56, 360)
+        Me.txtCopies.Location = New System.Drawing.Point(56, 316)
         Me.txtCopies.Name = "txtCopies"
         Me.txtCopies.Size = New System.Drawing.Size(40, 20)
         Me.txtCopies.TabIndex = 2
@@ -64,7 +64,7 @@ Partial Class frmBuild
         'cmdAdd
         '
         Me.cmdAdd.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.cmdAdd.Location = New System.Drawing.Point(112, 358)
+        Me.cmdAdd.Location = New System.Drawing.Point(104, 314)
         Me.cmdAdd.Name = "cmdAdd"
         Me.cmdAdd.Size = New System.Drawing.Size(80, 24)
         Me.cmdAdd.TabIndex = 3
@@ -73,7 +73,7 @@ Partial Class frmBuild
         'cmdRemove
         '
         Me.cmdRemove.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.cmdRemove.Location = New System.Drawing.Point(200, 358)
+        Me.cmdRemove.Location = New System.Drawing.Point(192, 314)
         Me.cmdRemove.Name = "cmdRemove"
         Me.cmdRemove.Size = New System.Drawing.Size(80, 24)
         Me.cmdRemove.TabIndex = 4
@@ -86,14 +86,14 @@ Partial Class frmBuild
         Me.lstCiD.HideSelection = False
         Me.lstCiD.MultiSelect = False
         Me.lstCiD.View = System.Windows.Forms.View.Details
-        Me.lstCiD.Location = New System.Drawing.Point(312, 8)
+        Me.lstCiD.Location = New System.Drawing.Point(288, 8)
         Me.lstCiD.Name = "lstCiD"
-        Me.lstCiD.Size = New System.Drawing.Size(448, 344)
+        Me.lstCiD.Size = New System.Drawing.Size(400, 296)
         Me.lstCiD.TabIndex = 5
         '
         'lbl2
         '
-        Me.lbl2.Location = New System.Drawing.Point(312, 364)
+        Me.lbl2.Location = New System.Drawing.Point(288, 320)
         Me.lbl2.Name = "lbl2"
         Me.lbl2.Size = New System.Drawing.Size(88, 16)
         Me.lbl2.TabIndex = 6
@@ -101,16 +101,16 @@ Partial Class frmBuild
         '
         'lblTotal
         '
-        Me.lblTotal.Location = New System.Drawing.Point(400, 364)
+        Me.lblTotal.Location = New System.Drawing.Point(376, 320)
         Me.lblTotal.Name = "lblTotal"
-        Me.lblTotal.Size = New System.Drawing.Size(48, 16)
+        Me.lblTotal.Size = New System.Drawing.Size(40, 16)
         Me.lblTotal.TabIndex = 7
         Me.lblTotal.Text = "0"
         '
         'cmdStats
         '
         Me.cmdStats.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.cmdStats.Location = New System.Drawing.Point(496, 358)
+        Me.cmdStats.Location = New System.Drawing.Point(424, 314)
         Me.cmdStats.Name = "cmdStats"
         Me.cmdStats.Size = New System.Drawing.Size(80, 24)
         Me.cmdStats.TabIndex = 8
@@ -119,7 +119,7 @@ Partial Class frmBuild
         'cmdProxy
         '
         Me.cmdProxy.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.cmdProxy.Location = New System.Drawing.Point(584, 358)
+        Me.cmdProxy.Location = New System.Drawing.Point(512, 314)
         Me.cmdProxy.Name = "cmdProxy"
         Me.cmdProxy.Size = New System.Drawing.Size(80, 24)
         Me.cmdProxy.TabIndex = 9
@@ -128,7 +128,7 @@ Partial Class frmBuild
         'cmdClose
         '
         Me.cmdClose.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.cmdClose.Location = New System.Drawing.Point(680, 358)
+        Me.cmdClose.Location = New System.Drawing.Point(608, 314)
         Me.cmdClose.Name = "cmdClose"
         Me.cmdClose.Size = New System.Drawing.Size(80, 24)
         Me.cmdClose.TabIndex = 10
@@ -137,7 +137,7 @@ Partial Class frmBuild
         'frmBuild
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.ClientSize = New System.Drawing.Size(768, 392)
+        Me.ClientSize = New System.Drawing.Size(696, 348)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.cmdClose, Me.cmdProxy, Me.cmdStats, Me.lblTotal, Me.lbl2, Me.lstCiD, Me.cmdRemove, Me.cmdAdd, Me.txtCopies, Me.lbl1, Me.lstLib})
         Me.Name = "frmBuild"
         Me.Text = "Deck Editor"

@@ -112,6 +112,13 @@ Public Module Helpers
     End Function
 
     ''' <summary>
+    ''' Enter released in a box, as the user's key press raises it.
+    ''' </summary>
+    Public Sub PressEnter(ByVal box As Control)
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    ''' <summary>
     ''' The text of a message box.
     ''' </summary>
     Public Function MessageText(ByVal f As Form) As String

@@ -32,7 +32,7 @@ Public Class LibraryTests
         Assert.Equal({"Ember Hound, 4E"}, Results())
         frmL.cmbType.SelectedIndex = 1
         frmL.txtSearch.Text = "Artifact"
-        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frmL.txtSearch, {New KeyEventArgs(Keys.Enter)})
+        PressEnter(frmL.txtSearch)
         Assert.Equal({"Clockwork Sentry, AQ", "Iron Lodestone, AL"}, Results())
         Assert.Equal("2/4", frmL.lblPT.Text)
         frmL.cmbType.SelectedIndex = 3

@@ -135,7 +135,7 @@ Public Class RecorderTests
                                             Dim names As frmName = CType(f, frmName)
                                             Assert.Equal({"Bob"}, names.txtName.Items.Cast(Of Object)())
                                             names.txtName.Text = "Hal"
-                                            GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(names.txtName, {New KeyEventArgs(Keys.Enter)})
+                                            PressEnter(names.txtName)
                                         End Sub)
         rs.cmdForefitY.PerformClick()
         Assert.Equal("Enemy: Hal", rs.grpEnemy.Text)

@@ -104,7 +104,7 @@ Partial Class frmCreature
         '
         Me.lblCount.Location = New System.Drawing.Point(176, 92)
         Me.lblCount.Name = "lblCount"
-        Me.lblCount.Size = New System.Drawing.Size(25, 13)
+        Me.lblCount.Size = New System.Drawing.Size(25, 16)
         Me.lblCount.TabIndex = 19
         Me.lblCount.Text = "0"
         '

@@ -84,7 +84,7 @@ Partial Public Class frmStorage
         '
         Me.lblCount.Location = New System.Drawing.Point(64, 88)
         Me.lblCount.Name = "lblCount"
-        Me.lblCount.Size = New System.Drawing.Size(144, 13)
+        Me.lblCount.Size = New System.Drawing.Size(144, 16)
         Me.lblCount.TabIndex = 19
         '
         'lblC

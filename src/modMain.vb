@@ -22,7 +22,6 @@ Module modMain
         strPathStatment = IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location)
         strConn = "Data Source=" & IO.Path.Combine(strPathStatment, "TheScore.db")
         strConn1 = "Data Source=" & IO.Path.Combine(strPathStatment, "Cards.db")
-        GetSetReg()
         Dim R As New clsREG
         If New frmTry().ShowDialog() = DialogResult.OK And 30 - Val(R.getValue("Shows")) > 0 Then
             R.setValue("Shows", Val(R.getValue("Shows")) + 1)

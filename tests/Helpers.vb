@@ -37,11 +37,10 @@ Public Module Helpers
     End Function
 
     ''' <summary>
-    ''' Fresh databases and colours, then the main window as Sub Main opens it.
+    ''' Fresh databases, then the main window as Sub Main opens it.
     ''' </summary>
     Public Function OpenMain() As frmMain
         NewDatabases()
-        GetSetReg()
         frmX = New frmMain
         frmX.Show()
         Return frmX

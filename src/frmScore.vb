@@ -301,9 +301,6 @@ Public Class frmScore
     Private Sub mnuNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuNew.Click
         Dim frmX As New Form
         Dim result As DialogResult
-        ' The clock is stopped and zeroed before the confirmation is shown.
-        lngMatchTime = 0
-        matchTimer.Enabled = False
         result = MsgBox("Are You sure you want to do this?", MsgBoxStyle.OKCancel, "Start New Game")
         If result = DialogResult.OK Then
             ' When both sides are still alive, no result is recorded. The user must either use a
@@ -322,9 +319,13 @@ Public Class frmScore
                 End If
             Else
                 ' A side at zero or below means the game has ended, so its result is recorded
-                ' before the board is reset.
-                SaveData(False, "")
+                ' before the board is reset. A failed save keeps the board.
+                If SaveData(False, "") = False Then Exit Sub
             End If
+            ' The clock is stopped and zeroed only once the new game is confirmed, so a cancelled
+            ' New Game leaves the current game's clock running.
+            lngMatchTime = 0
+            matchTimer.Enabled = False
             ' The log must be closed before it can be copied to the user's file.
             FileClose(fileNum)
             result = MsgBox("Do you want to save the Round Data?", MsgBoxStyle.YesNo, "Save Round Data")
@@ -404,7 +405,7 @@ Public Class frmScore
     Private Sub cmdForefitY_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdForefitY.Click
         Dim frmX As New Form
         Dim result As DialogResult
-        SaveData(True, "You")
+        If SaveData(True, "You") = False Then Exit Sub
         FileClose(fileNum)
         result = MsgBox("Do you want to save the Round Data?", MsgBoxStyle.YesNo, "Save Round Data")
         If result = DialogResult.Yes Then
@@ -469,7 +470,7 @@ Public Class frmScore
     Private Sub cmdForefitE_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdForefitE.Click
         Dim frmX As New Form
         Dim result As DialogResult
-        SaveData(True, "Enemy")
+        If SaveData(True, "Enemy") = False Then Exit Sub
         FileClose(fileNum)
         result = MsgBox("Do you want to save the Round Data?", MsgBoxStyle.YesNo, "Save Round Data")
         If result = DialogResult.Yes Then
@@ -617,7 +618,11 @@ Public Class frmScore
             matchTimer.Enabled = True
         End If
     End Function
-    Private Function SaveData(ByVal forefit As Boolean, ByVal player As String)
+    ''' <summary>
+    ''' True once the result row is committed. A failure is shown to the user, and the callers then
+    ''' keep the board so the game can be saved again.
+    ''' </summary>
+    Private Function SaveData(ByVal forefit As Boolean, ByVal player As String) As Boolean
         Dim cnTemp As New ADODB.Connection
         Dim rs As New ADODB.Recordset
         Application.DoEvents()
@@ -676,6 +681,7 @@ Public Class frmScore
                 .Update()
             End With
             cnTemp.CommitTrans()
+            SaveData = True
             If cnTemp.State = ADODB.ObjectStateEnum.adStateOpen Then
                 rs.Close()
                 cnTemp.Close()
@@ -697,7 +703,13 @@ Public Class frmScore
                 cnTemp = Nothing
             End If
         Catch ex As Exception
+            ' An insert that failed before the commit is rolled back.
+            If SaveData = False And cnTemp.State = ADODB.ObjectStateEnum.adStateOpen Then cnTemp.RollbackTrans()
+            MsgBox(ex.Message)
         Finally
+            If Not cnTemp Is Nothing AndAlso cnTemp.State = ADODB.ObjectStateEnum.adStateOpen Then
+                cnTemp.Close()
+            End If
         End Try
     End Function
 #End Region
@@ -715,8 +727,9 @@ Public Class frmScore
                     e.Cancel = True
                 End If
             Else
-                ' A side at zero or below has ended the game, so the result is saved on close.
-                SaveData(False, "")
+                ' A side at zero or below has ended the game, so the result is saved on close. A
+                ' save that fails keeps the form open.
+                e.Cancel = Not SaveData(False, "")
             End If
         End If
     End Sub
@@ -735,7 +748,7 @@ Public Class frmScore
 #Region "Pause"
     Private Sub mnuPause_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuPause.Click
         ' Pause stops the clock and disables every scoring, round and forfeit button until it is
-        ' toggled off.
+        ' toggled off. The clock then runs again only while both sides are alive.
         If mnuPause.Checked = False Then
             mnuPause.Checked = True
             matchTimer.Enabled = False
@@ -749,7 +762,7 @@ Public Class frmScore
             cmdRoundData.Enabled = False
         Else
             mnuPause.Checked = False
-            matchTimer.Enabled = True
+            CheckLife()
             cmdForefitY.Enabled = True
             cmdForefitE.Enabled = True
             cmdAdd.Enabled = True

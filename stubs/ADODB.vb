@@ -61,6 +61,10 @@ Namespace Global.ADODB
         Public Sub CommitTrans()
             Execute("COMMIT")
         End Sub
+
+        Public Sub RollbackTrans()
+            Execute("ROLLBACK")
+        End Sub
     End Class
 
     Public Class Field

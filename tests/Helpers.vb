@@ -77,7 +77,7 @@ Public Module Helpers
                                  ' so that the test fails rather than waits.
                                  If Date.Now - started > TimeSpan.FromSeconds(10) Then
                                      tmr.Stop()
-                                     For Each f As Form In seen.Where(Function(w) w.Visible And w.Modal).ToList()
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(w) w.Visible And w.Modal).ToList()
                                          f.DialogResult = DialogResult.Cancel
                                      Next
                                  End If

@@ -85,6 +85,38 @@ Public Class RecorderTests
     End Sub
 
     <Fact>
+    Public Sub AResultThatCannotBeSavedIsShownAndTheGameKeptToSaveAgain()
+        Query("Create trigger NoSave before insert on SinglePlayer begin select raise(abort, 'disk full'); end")
+        Dim said As String = ""
+        Answer(Sub(f)
+                   said = MessageText(f)
+                   f.DialogResult = DialogResult.OK
+               End Sub)
+        rs.cmdForefitY.PerformClick()
+        Assert.Contains("disk full", said)
+        Assert.Equal("Enemy: Bob", rs.grpEnemy.Text)
+        Assert.Equal(1L, GameNum())
+        Query("Drop trigger NoSave")
+        Answer(Reply(DialogResult.No), EnemyName("Ivy"))
+        rs.cmdForefitY.PerformClick()
+        Assert.Equal("Bob", Games().Rows(0)("EnemyName"))
+    End Sub
+
+    <Fact>
+    Public Sub ACancelledNewGameLeavesTheClockRunning()
+        Dim tick As Action = Sub() GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rs.matchTimer, {EventArgs.Empty})
+        tick()
+        tick()
+        Answer(Reply(DialogResult.Cancel))
+        rs.mnuNew.PerformClick()
+        Answer(Reply(DialogResult.OK), Reply(DialogResult.Yes), Reply(DialogResult.OK))
+        rs.mnuNew.PerformClick()
+        Assert.True(rs.matchTimer.Enabled)
+        tick()
+        Assert.DoesNotMatch(" - 0:0:[01]$", rs.Text)
+    End Sub
+
+    <Fact>
     Public Sub TurnsAlternateFromWhoeverGoesFirst()
         rs.cmdRound.PerformClick()
         Assert.Equal("Enemy", rs.lblPT.Text)

@@ -191,15 +191,17 @@ Public Class frmMain
   End Sub
 
   ''' <summary>
-  ''' Written on every close so the next Load can restore the window. WindowState is saved as its
-  ''' integer value.
+  ''' Written on every close but a minimized one, so the next Load can restore the window where it
+  ''' was last shown. WindowState is saved as its integer value.
   ''' </summary>
   Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-    SaveSetting("The Score", "Loads", "Height", CStr(Me.Height))
-    SaveSetting("The Score", "Loads", "Width", CStr(Me.Width))
-    SaveSetting("The Score", "Loads", "Top", CStr(Me.Top))
-    SaveSetting("The Score", "Loads", "Left", CStr(Me.Left))
-    SaveSetting("The Score", "Loads", "WindowState", CStr(Me.WindowState))
+    If Me.WindowState <> FormWindowState.Minimized Then
+      SaveSetting("The Score", "Loads", "Height", CStr(Me.Height))
+      SaveSetting("The Score", "Loads", "Width", CStr(Me.Width))
+      SaveSetting("The Score", "Loads", "Top", CStr(Me.Top))
+      SaveSetting("The Score", "Loads", "Left", CStr(Me.Left))
+      SaveSetting("The Score", "Loads", "WindowState", CStr(Me.WindowState))
+    End If
   End Sub
 
   Private Sub mnuAbout_Click(ByVal sender As Object, _

@@ -54,9 +54,9 @@ Public Class frmName
                 txtName.Items.Add(rsData.Fields("EnemyName").Value)
                 rsData.MoveNext()
             Loop
-            rsData.Close()
-            curConn.Close()
         End If
+        rsData.Close()
+        curConn.Close()
 
         rsData = Nothing
         curConn = Nothing

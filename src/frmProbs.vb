@@ -345,7 +345,8 @@ Public Class frmProbs
     End Sub
 
     Private Sub txtcr_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcr.TextChanged
-        tvdp.SelectedNode = tvdp.SelectedNode
+        ' Selecting the same node again raises no AfterSelect, so the labels are worked out here.
+        If Not tvdp.SelectedNode Is Nothing Then tvdp_AfterSelect(tvdp, New TreeViewEventArgs(tvdp.SelectedNode))
     End Sub
 
     Private Sub tvdp_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvdp.AfterSelect
@@ -378,18 +379,18 @@ Public Class frmProbs
             ' Each fixed turn n divides the copies by lngT - (6 + n), the cards left after a
             ' seven-card opening hand and one draw per turn. This is the chance for that single
             ' draw, not a running total. Example: 60 cards and 4 copies give 4/53 = 7.55% on turn
-            ' 1 and 4/44 = 9.09% on turn 10. Integer "/" yields a Double, so a deck of 16 or fewer
-            ' cards raises no exception here.
-            Me.lblr1.Text = Format((intC / (lngT - 7)) * 100, "###.##") & "%"
-            Me.lblr2.Text = Format((intC / (lngT - 8)) * 100, "###.##") & "%"
-            Me.lblr3.Text = Format((intC / (lngT - 9)) * 100, "###.##") & "%"
-            Me.lblr4.Text = Format((intC / (lngT - 10)) * 100, "###.##") & "%"
-            Me.lblr5.Text = Format((intC / (lngT - 11)) * 100, "###.##") & "%"
-            Me.lblr6.Text = Format((intC / (lngT - 12)) * 100, "###.##") & "%"
-            Me.lblr7.Text = Format((intC / (lngT - 13)) * 100, "###.##") & "%"
-            Me.lblr8.Text = Format((intC / (lngT - 14)) * 100, "###.##") & "%"
-            Me.lblr9.Text = Format((intC / (lngT - 15)) * 100, "###.##") & "%"
-            Me.lblr10.Text = Format((intC / (lngT - 16)) * 100, "###.##") & "%"
+            ' 1 and 4/44 = 9.09% on turn 10. As for the entered turn below, the result is capped
+            ' at 100% when the copies meet or exceed the cards left.
+            Me.lblr1.Text = IIf(intC >= lngT - 7, "100%", Format((intC / (lngT - 7)) * 100, "###.##") & "%")
+            Me.lblr2.Text = IIf(intC >= lngT - 8, "100%", Format((intC / (lngT - 8)) * 100, "###.##") & "%")
+            Me.lblr3.Text = IIf(intC >= lngT - 9, "100%", Format((intC / (lngT - 9)) * 100, "###.##") & "%")
+            Me.lblr4.Text = IIf(intC >= lngT - 10, "100%", Format((intC / (lngT - 10)) * 100, "###.##") & "%")
+            Me.lblr5.Text = IIf(intC >= lngT - 11, "100%", Format((intC / (lngT - 11)) * 100, "###.##") & "%")
+            Me.lblr6.Text = IIf(intC >= lngT - 12, "100%", Format((intC / (lngT - 12)) * 100, "###.##") & "%")
+            Me.lblr7.Text = IIf(intC >= lngT - 13, "100%", Format((intC / (lngT - 13)) * 100, "###.##") & "%")
+            Me.lblr8.Text = IIf(intC >= lngT - 14, "100%", Format((intC / (lngT - 14)) * 100, "###.##") & "%")
+            Me.lblr9.Text = IIf(intC >= lngT - 15, "100%", Format((intC / (lngT - 15)) * 100, "###.##") & "%")
+            Me.lblr10.Text = IIf(intC >= lngT - 16, "100%", Format((intC / (lngT - 16)) * 100, "###.##") & "%")
             ' The entered turn t leaves lngT - (t + 7) cards: seven for the opening hand plus one
             ' per turn. txtcr starts as "000", and Val gives 0 for that and for text that is not
             ' numeric. When the copies meet or exceed the cards left, including when none or fewer

@@ -45,6 +45,7 @@ Public Class frmScoreMP
         grpE6.ForeColor = txtColor
         grpE7.ForeColor = txtColor
         cmdYAdd.ForeColor = txtColor
+        cmdYSub.ForeColor = txtColor
         cmdE1Add.ForeColor = txtColor
         cmdE2Add.ForeColor = txtColor
         cmdE3Add.ForeColor = txtColor
@@ -97,6 +98,7 @@ Public Class frmScoreMP
         grpE6.BackColor = bgColor
         grpE7.BackColor = bgColor
         cmdYAdd.BackColor = bgColor
+        cmdYSub.BackColor = bgColor
         cmdE1Add.BackColor = bgColor
         cmdE2Add.BackColor = bgColor
         cmdE3Add.BackColor = bgColor

@@ -46,6 +46,7 @@ Public Class frmView
         ' The recordset becomes the data for the report's first table.
         rptDoc.Database.Tables(0).SetDataSource(rs)
         crview.ReportSource = rptDoc
+        adoConn.Close()
     End Sub
     Public Property SetReport() As Integer
         Get

@@ -66,9 +66,7 @@ Public Class DeckTests
         Assert.Equal("7.55%", probs.lblr1.Text)
         Assert.Equal("9.09%", probs.lblr10.Text)
         Assert.Equal("8%", probs.lblrc.Text)
-        probs.tvdp.SelectedNode = probs.tvdp.Nodes(43)
         probs.txtcr.Text = "50"
-        probs.tvdp.SelectedNode = probs.tvdp.Nodes(43).Nodes(0)
         Assert.Equal("100%", probs.lblrc.Text)
     End Sub
 

@@ -28,7 +28,7 @@ Public Class frmDepletion
 
     End Property
 
-    Private Sub frmCreature_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDepletion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GetSettings()
         Me.Text = "Depletion: " & "Owner - " & ownerName
         ' The count restarts at 0 every time the form loads.

@@ -15,7 +15,7 @@ Partial Public Class frmStorage
             ownerName = value
         End Set
     End Property
-    Private Sub frmCreature_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmStorage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GetSettings()
         ' SetOwner must be assigned before the form loads, or the title shows no owner.
         Me.Text = "Storage: Owner - " & ownerName

@@ -54,7 +54,7 @@ Partial Class frmMain
   Friend WithEvents mnuCE As System.Windows.Forms.MenuItem
   Friend WithEvents mnuCY As System.Windows.Forms.MenuItem
   Friend WithEvents mnuDY As System.Windows.Forms.MenuItem
-  Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+  Friend WithEvents mnuMTGHP As System.Windows.Forms.MenuItem
   Friend WithEvents mnuSY As System.Windows.Forms.MenuItem
   Friend WithEvents mnuSE As System.Windows.Forms.MenuItem
   Friend WithEvents mnuEyou As System.Windows.Forms.MenuItem
@@ -101,7 +101,7 @@ Partial Class frmMain
     Me.mnuHelpFile = New System.Windows.Forms.MenuItem
     Me.mnuSep12 = New System.Windows.Forms.MenuItem
     Me.mnuMMHP = New System.Windows.Forms.MenuItem
-    Me.MenuItem2 = New System.Windows.Forms.MenuItem
+    Me.mnuMTGHP = New System.Windows.Forms.MenuItem
     Me.colorDlg = New System.Windows.Forms.ColorDialog
     '
     'mnuMain
@@ -321,7 +321,7 @@ Partial Class frmMain
     'mnuHelp
     '
     Me.mnuHelp.Index = 4
-    Me.mnuHelp.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuAbout, Me.mnuHelpFile, Me.mnuSep12, Me.mnuMMHP, Me.MenuItem2})
+    Me.mnuHelp.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuAbout, Me.mnuHelpFile, Me.mnuSep12, Me.mnuMMHP, Me.mnuMTGHP})
     Me.mnuHelp.MergeOrder = 50
     Me.mnuHelp.MergeType = System.Windows.Forms.MenuMerge.Add
     Me.mnuHelp.Text = "&Help"
@@ -346,10 +346,10 @@ Partial Class frmMain
     Me.mnuMMHP.Index = 3
     Me.mnuMMHP.Text = "Northwind Games Home Page"
     '
-    'MenuItem2
+    'mnuMTGHP
     '
-    Me.MenuItem2.Index = 4
-    Me.MenuItem2.Text = "Magic the Gathering Home Page"
+    Me.mnuMTGHP.Index = 4
+    Me.mnuMTGHP.Text = "Magic the Gathering Home Page"
     '
     'colorDlg
     '

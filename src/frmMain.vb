@@ -362,7 +362,7 @@ Public Class frmMain
     Cursor.Current = System.Windows.Forms.Cursors.Default
   End Sub
 
-  Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+  Private Sub mnuMTGHP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMTGHP.Click
     Cursor.Current = New Cursor(modMain.strPathStatment & "\Images\Cursors\wait.cur")
     Dim aProcess As Process
     Dim strURL As String = "http://www.cardpages.example"

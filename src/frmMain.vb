@@ -28,11 +28,10 @@ Public Class frmMain
 
   Private Sub mnuSearch_Click(ByVal sender As Object, _
      ByVal e As System.EventArgs) Handles mnuSearch.Click
-    Dim bolTrue As Boolean = True
     Cursor.Current = New Cursor(modMain.strPathStatment & "\Images\Cursors\wait.cur")
     ' The flag is set before the form is created, so a second click is refused even while the
     ' first window is still loading.
-    If SearchIsOpen = bolTrue Then
+    If SearchIsOpen Then
       MsgBox("Cannot have more than one Search open at a time.")
       Exit Sub
     Else
@@ -99,10 +98,10 @@ Public Class frmMain
   Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     ' GetSetting returns a string that is converted to Integer on assignment. With nothing stored
     ' the window opens at 728 x 472 in the top-left corner.
-    Me.Height = GetSetting("The Score", "Loads", "Height", CStr(472))
-    Me.Width = GetSetting("The Score", "Loads", "Width", CStr(728))
-    Me.Top = GetSetting("The Score", "Loads", "Top", CStr(0))
-    Me.Left = GetSetting("The Score", "Loads", "Left", CStr(0))
+    Me.Height = GetSetting("The Score", "Loads", "Height", "472")
+    Me.Width = GetSetting("The Score", "Loads", "Width", "728")
+    Me.Top = GetSetting("The Score", "Loads", "Top", "0")
+    Me.Left = GetSetting("The Score", "Loads", "Left", "0")
     ' Colours are applied after the size and position are restored.
     Call GetSettings()
     Me.WindowState = FormWindowState.Minimized
@@ -113,7 +112,6 @@ Public Class frmMain
 
   Private Sub mnuTextColor_Click(ByVal sender As Object, _
      ByVal e As System.EventArgs) Handles mnuTextColor.Click
-    Dim bolTrue As Boolean = True
     Dim ColorConv As New ColorConverter
     Dim Results As DialogResult
     Results = colorDlg.ShowDialog
@@ -132,19 +130,19 @@ Public Class frmMain
       ' holds the open form, or this line fails. Only the single-instance windows are refreshed
       ' here. Creature, depletion, storage, die roller, stats and who-goes-first windows keep
       ' their old colours.
-      If RecorderIsOpen = bolTrue Then
+      If RecorderIsOpen Then
         frmRS.GetSettings()
       End If
-      If SearchIsOpen = bolTrue Then
+      If SearchIsOpen Then
         frmS.GetSettings()
       End If
-      If TrackerIsOpen = bolTrue Then
+      If TrackerIsOpen Then
         frmMP.GetSettings()
       End If
-      If BuildIsOpen = bolTrue Then
+      If BuildIsOpen Then
         frmB.GetSettings()
       End If
-      If LibraryIsOpen = bolTrue Then
+      If LibraryIsOpen Then
         frmL.GetSettings()
       End If
     End With
@@ -152,7 +150,6 @@ Public Class frmMain
 
   Private Sub mnuBGColor_Click(ByVal sender As Object, _
      ByVal e As System.EventArgs) Handles mnuBGColor.Click
-    Dim bolTrue As Boolean = True
     Dim ColorConv As New ColorConverter
     Dim Results As DialogResult
     Results = colorDlg.ShowDialog
@@ -163,19 +160,19 @@ Public Class frmMain
     End If
     GetSettings()
     With Me
-      If RecorderIsOpen = bolTrue Then
+      If RecorderIsOpen Then
         frmRS.GetSettings()
       End If
-      If SearchIsOpen = bolTrue Then
+      If SearchIsOpen Then
         frmS.GetSettings()
       End If
-      If TrackerIsOpen = bolTrue Then
+      If TrackerIsOpen Then
         frmMP.GetSettings()
       End If
-      If BuildIsOpen = bolTrue Then
+      If BuildIsOpen Then
         frmB.GetSettings()
       End If
-      If LibraryIsOpen = bolTrue Then
+      If LibraryIsOpen Then
         frmL.GetSettings()
       End If
     End With
@@ -304,9 +301,8 @@ Public Class frmMain
 
   Private Sub mnuSPR_Click(ByVal sender As Object, _
      ByVal e As System.EventArgs) Handles mnuSPR.Click
-    Dim bolTrue As Boolean = True
     Cursor.Current = New Cursor(modMain.strPathStatment & "\Images\Cursors\wait.cur")
-    If RecorderIsOpen = bolTrue Then
+    If RecorderIsOpen Then
       MsgBox("Cannot have more than one Recorder open at a time.")
       Exit Sub
     End If
@@ -320,9 +316,8 @@ Public Class frmMain
 
   Private Sub mnuMPFFA_Click(ByVal sender As Object, _
      ByVal e As System.EventArgs) Handles mnuMPFFA.Click
-    Dim bolTrue As Boolean = True
     Cursor.Current = New Cursor(modMain.strPathStatment & "\Images\Cursors\wait.cur")
-    If TrackerIsOpen = bolTrue Then
+    If TrackerIsOpen Then
       MsgBox("Cannot have more than one Recorder open at a time.")
       Exit Sub
     End If
@@ -338,9 +333,8 @@ Public Class frmMain
 
   Private Sub mnuMPTeams_Click(ByVal sender As Object, _
      ByVal e As System.EventArgs) Handles mnuMPTeams.Click
-    Dim bolTrue As Boolean = True
     Cursor.Current = New Cursor(modMain.strPathStatment & "\Images\Cursors\wait.cur")
-    If TrackerIsOpen = bolTrue Then
+    If TrackerIsOpen Then
       MsgBox("Cannot have more than one Recorder open at a time.")
       Exit Sub
     End If
@@ -354,30 +348,23 @@ Public Class frmMain
 
   Private Sub mnuMMHP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMMHP.Click
     Cursor.Current = New Cursor(modMain.strPathStatment & "\Images\Cursors\wait.cur")
-    Dim aProcess As Process
     Dim strURL As String = "http://www.northwindgames.example"
-    aProcess = New Process()
-    aProcess.EnableRaisingEvents = False
     Process.Start("IExplore.exe", strURL)
     Cursor.Current = System.Windows.Forms.Cursors.Default
   End Sub
 
   Private Sub mnuMTGHP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMTGHP.Click
     Cursor.Current = New Cursor(modMain.strPathStatment & "\Images\Cursors\wait.cur")
-    Dim aProcess As Process
     Dim strURL As String = "http://www.cardpages.example"
-    aProcess = New Process()
-    aProcess.EnableRaisingEvents = False
     Process.Start("IExplore.exe", strURL)
     Cursor.Current = System.Windows.Forms.Cursors.Default
   End Sub
 
   Private Sub mnuStats_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuStats.Click
-    Dim bolTrue As Boolean = True
     Cursor.Current = New Cursor(modMain.strPathStatment & "\Images\Cursors\wait.cur")
         ' A second request is ignored without a message. The deck editor and the library behave
         ' the same way.
-        If StatsIsOpen = bolTrue Then
+        If StatsIsOpen Then
             Exit Sub
         Else
             StatsIsOpen = True
@@ -398,9 +385,8 @@ Public Class frmMain
   End Sub
 
   Private Sub mnuDeck_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuDeck.Click
-    Dim bolTrue As Boolean = True
     Cursor.Current = New Cursor(modMain.strPathStatment & "\Images\Cursors\wait.cur")
-        If BuildIsOpen = bolTrue Then
+        If BuildIsOpen Then
             Exit Sub
         Else
             BuildIsOpen = True
@@ -412,9 +398,8 @@ Public Class frmMain
   End Sub
 
   Private Sub mnuLibrary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLibrary.Click
-        Dim bolTrue As Boolean = True
         ' No wait cursor is shown for the library.
-        If LibraryIsOpen = bolTrue Then
+        If LibraryIsOpen Then
             Exit Sub
         Else
             LibraryIsOpen = True
@@ -425,18 +410,15 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuWGF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWGF.Click
-        Dim frmWho As New Form
+        Dim frmWho As Form
         frmWho = New frmGoFirst
         frmWho.MdiParent = Me
         frmWho.Show()
     End Sub
 
     Private Sub mnuHelpFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpFile.Click
-        Dim aProcess As Process
         Dim strName As String = "\TheScore.chm"
         Cursor.Current = New Cursor(modMain.strPathStatment & "\Images\Cursors\wait.cur")
-        aProcess = New Process()
-        aProcess.EnableRaisingEvents = False
         ' The path is strPathStatment followed by "\TheScore.chm". Process.Start with only a file
         ' name opens it through the shell, in whatever program is associated with .chm files.
         Process.Start(strPathStatment & strName)

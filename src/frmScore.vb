@@ -33,7 +33,7 @@ Public Class frmScore
 #End Region
 
     Private Sub frmScore_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        Dim frmX As New Form
+        Dim frmX As Form
         Dim cnTemp As New ADODB.Connection
         Dim rs As New ADODB.Recordset
         Application.DoEvents()
@@ -92,7 +92,7 @@ Public Class frmScore
         Me.Close()
     End Sub
     Private Sub mnuEN_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuEN.Click
-        Dim frmX As New Form
+        Dim frmX As Form
         Dim result As DialogResult
         Dim strSave As String = grpEnemy.Text
         frmX = New frmName
@@ -299,7 +299,7 @@ Public Class frmScore
 
 #Region "New Game"
     Private Sub mnuNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuNew.Click
-        Dim frmX As New Form
+        Dim frmX As Form
         Dim result As DialogResult
         result = MsgBox("Are You sure you want to do this?", MsgBoxStyle.OKCancel, "Start New Game")
         If result = DialogResult.OK Then
@@ -403,7 +403,7 @@ Public Class frmScore
     ''' three reset blocks need to stay in step with one another.
     ''' </summary>
     Private Sub cmdForefitY_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdForefitY.Click
-        Dim frmX As New Form
+        Dim frmX As Form
         Dim result As DialogResult
         If SaveData(True, "You") = False Then Exit Sub
         FileClose(fileNum)
@@ -468,7 +468,7 @@ Public Class frmScore
     ''' An enemy forfeit records a Win for You, followed by the same reset.
     ''' </summary>
     Private Sub cmdForefitE_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdForefitE.Click
-        Dim frmX As New Form
+        Dim frmX As Form
         Dim result As DialogResult
         If SaveData(True, "Enemy") = False Then Exit Sub
         FileClose(fileNum)

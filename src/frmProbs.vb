@@ -96,7 +96,6 @@ Public Class frmProbs
         Next
         ' Make a new array with the type data (code above)
         myTypeArray = New Object(,) {{"Artifact", "Creature", "Enchantment", "Instant", "Land", "Sorcery"}, {lngB4, lngB3, lngB2, lngB5, lngB8, lngB10}}
-        myTypeArray = myTypeArray
         ' The node indices are positions in the tvEB node list set up in the designer. Adding,
         ' removing or reordering an edition there shifts every index here. Codes not listed leave
         ' the card out of the tree. Nodes are only ever added, so this relies on running once per
@@ -405,18 +404,16 @@ Public Class frmProbs
     End Sub
 
     Private Sub tc1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tc1.SelectedIndexChanged
-
-        Dim bolPH As Boolean = True
         ' The chart tabs need the style panel, so it is shown and the form grows to 528 pixels.
         ' The other tabs hide it and shrink the form to 472.
         If tc1.SelectedTab Is tp1 Or tc1.SelectedTab Is tp2 Then
             Me.Splitter1.Visible = True
             Me.p2.Visible = True
             Me.Height = 528
-            ' bolPH is always True, so this syncs the combo only once the form is visible. When
+            ' This syncs the combo only once the form is visible. When
             ' the index changes, cmbType_SelectedIndexChanged applies the same type back to the
             ' chart now shown. Any type other than a 2D or 3D bar maps to index 0.
-            If Me.Visible = bolPH Then
+            If Me.Visible Then
                 If tc1.SelectedTab Is tp1 Then
                     If CChart.chartType = MSChart20Lib.VtChChartType.VtChChartType3dBar Then
                         Me.cmbType.SelectedIndex = 2

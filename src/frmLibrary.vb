@@ -80,9 +80,8 @@ Public Class frmLibrary
             cmbResults.SelectedIndex = 0
         End If
 
-        ' A State of 1 is the ADODB open state.
-        If objConn.State = 1 Then
-            If objRST.State = 1 Then
+        If objConn.State = ADODB.ObjectStateEnum.adStateOpen Then
+            If objRST.State = ADODB.ObjectStateEnum.adStateOpen Then
                 objRST.Close()
             End If
             objConn.Close()
@@ -123,8 +122,8 @@ Public Class frmLibrary
             cmbResults.SelectedIndex = 0
         End If
 
-        If objConn.State = 1 Then
-            If objRST.State = 1 Then
+        If objConn.State = ADODB.ObjectStateEnum.adStateOpen Then
+            If objRST.State = ADODB.ObjectStateEnum.adStateOpen Then
                 objRST.Close()
             End If
             objConn.Close()
@@ -179,8 +178,8 @@ Public Class frmLibrary
             objRS = Nothing
         End If
 
-        If objConn.State = 1 Then
-            If objRST.State = 1 Then
+        If objConn.State = ADODB.ObjectStateEnum.adStateOpen Then
+            If objRST.State = ADODB.ObjectStateEnum.adStateOpen Then
                 objRST.Close()
             End If
             objConn.Close()

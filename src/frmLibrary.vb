@@ -56,7 +56,6 @@ Public Class frmLibrary
                 "order by NAME,Edition"
         End If
 
-        Dim objRS As ADODB.Recordset
         objConn.Open(strConn1)
         objRST = objConn.Execute(sFind)
 
@@ -66,15 +65,13 @@ Public Class frmLibrary
         ' -1, which still passes the <> 0 test. With no rows the list stays empty and the card
         ' details keep showing the previous card.
         If Not objRST.EOF And objRST.RecordCount <> 0 Then
-            objRS = objRST
-            Do While Not objRS.EOF
+            Do While Not objRST.EOF
                 ' The "Name, Edition" format is parsed back in cmbResults_SelectedIndexChanged, so
                 ' change both together.
-                Me.cmbResults.Items.Add(objRS.Fields("Name").Value & ", " & _
-                     objRS.Fields("Edition").Value)
-                objRS.MoveNext()
+                Me.cmbResults.Items.Add(objRST.Fields("Name").Value & ", " & _
+                     objRST.Fields("Edition").Value)
+                objRST.MoveNext()
             Loop
-            objRS = Nothing
             ' Clear reset the index to -1, so this raises SelectedIndexChanged and shows the first
             ' card.
             cmbResults.SelectedIndex = 0
@@ -104,21 +101,18 @@ Public Class frmLibrary
                 "order by NAME"
 
 
-        Dim objRS As ADODB.Recordset
         objConn.Open(strConn1)
         objRST = objConn.Execute(sFind)
 
         cmbResults.Items.Clear()
 
         If Not objRST.EOF And objRST.RecordCount <> 0 Then
-            objRS = objRST
-            Do While Not objRS.EOF
-                Me.cmbResults.Items.Add(objRS.Fields("Name").Value & ", " & _
-                     objRS.Fields("Edition").Value)
+            Do While Not objRST.EOF
+                Me.cmbResults.Items.Add(objRST.Fields("Name").Value & ", " & _
+                     objRST.Fields("Edition").Value)
 
-                objRS.MoveNext()
+                objRST.MoveNext()
             Loop
-            objRS = Nothing
             cmbResults.SelectedIndex = 0
         End If
 
@@ -160,22 +154,19 @@ Public Class frmLibrary
             " order by NAME"
         End If
 
-        Dim objRS As ADODB.Recordset
         objConn.Open(strConn1)
         objRST = objConn.Execute(sSearch)
 
         ' Only the first matching row is shown.
         If Not objRST.EOF And objRST.RecordCount <> 0 Then
-            objRS = objRST
             ' Appending an empty string makes a null field show as blank text.
-            lblName.Text = objRS.Fields("Name").Value & ("")
-            lblCost.Text = objRS.Fields("Cost").Value & ("")
-            lblColor.Text = objRS.Fields("Color").Value & ("")
-            lblType.Text = objRS.Fields("Type").Value & ("")
-            lblPT.Text = objRS.Fields("PT").Value & ("")
-            lblCMC.Text = objRS.Fields("Mana").Value & ("")
-            lblText.Text = objRS.Fields("CardText").Value & ("")
-            objRS = Nothing
+            lblName.Text = objRST.Fields("Name").Value & ("")
+            lblCost.Text = objRST.Fields("Cost").Value & ("")
+            lblColor.Text = objRST.Fields("Color").Value & ("")
+            lblType.Text = objRST.Fields("Type").Value & ("")
+            lblPT.Text = objRST.Fields("PT").Value & ("")
+            lblCMC.Text = objRST.Fields("Mana").Value & ("")
+            lblText.Text = objRST.Fields("CardText").Value & ("")
         End If
 
         If objConn.State = ADODB.ObjectStateEnum.adStateOpen Then

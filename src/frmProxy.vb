@@ -29,7 +29,6 @@ Public Class frmProxy
         Dim objDataRow As DataRow
         Dim objDataSet1 As DataSet
         Dim objDataTable As DataTable
-        objDataSet1 = New DataSet
 
         'Create and fill your data table
         objDataTable = New DataTable("Cards")
@@ -150,7 +149,6 @@ Public Class frmProxy
         objPrimaryKeyColumns(0) = objDataTable.Columns("ID")
         objDataTable.PrimaryKey = objPrimaryKeyColumns
 
-        ' This replaces the DataSet made earlier; only this one receives the table.
         objDataSet1 = New DataSet
 
         objDataSet1.Tables.Add(objDataTable)

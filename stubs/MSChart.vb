@@ -63,21 +63,22 @@ Namespace Global.AxMSChart20Lib
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             Dim lineHeight As Integer = Font.Height + 4
-            Dim brush As New SolidBrush(ForeColor)
-            e.Graphics.DrawString(Title, Font, brush, 4, 4)
-            e.Graphics.DrawString(ChartStyle.ToString(), Font, brush, 4, 4 + lineHeight)
-            If Data Is Nothing Then Return
-            Dim total As Double = 0
-            For col As Integer = 0 To Data.GetUpperBound(1)
-                total += Val(Data(1, col))
-            Next
-            For col As Integer = 0 To Data.GetUpperBound(1)
-                Dim y As Integer = 4 + (col + 3) * lineHeight
-                e.Graphics.DrawString(Data(0, col) & ": " & Data(1, col), Font, brush, 4, y)
-                If total > 0 Then
-                    e.Graphics.FillRectangle(Brushes.SteelBlue, 150, y, CInt((Width - 160) * Val(Data(1, col)) / total), lineHeight - 4)
-                End If
-            Next
+            Using brush As New SolidBrush(ForeColor)
+                e.Graphics.DrawString(Title, Font, brush, 4, 4)
+                e.Graphics.DrawString(ChartStyle.ToString(), Font, brush, 4, 4 + lineHeight)
+                If Data Is Nothing Then Return
+                Dim total As Double = 0
+                For col As Integer = 0 To Data.GetUpperBound(1)
+                    total += Val(Data(1, col))
+                Next
+                For col As Integer = 0 To Data.GetUpperBound(1)
+                    Dim y As Integer = 4 + (col + 3) * lineHeight
+                    e.Graphics.DrawString(Data(0, col) & ": " & Data(1, col), Font, brush, 4, y)
+                    If total > 0 Then
+                        e.Graphics.FillRectangle(Brushes.SteelBlue, 150, y, CInt((Width - 160) * Val(Data(1, col)) / total), lineHeight - 4)
+                    End If
+                Next
+            End Using
         End Sub
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
